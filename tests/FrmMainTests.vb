@@ -1,3 +1,6 @@
+' Mono's WinForms is not thread-safe: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class FrmMainTests
 
     <Fact>
